@@ -60,7 +60,6 @@ Partial Class frmAssessment
         Me.grpQuestion1.Name = "grpQuestion1"
         Me.grpQuestion1.Size = New System.Drawing.Size(436, 94)
         Me.grpQuestion1.TabIndex = 1
-        Me.grpQuestion1.TabStop = False
         Me.grpQuestion1.Text = "1. Which drum is played with a foot pedal?"
         '
         'radAnswer1A
@@ -99,7 +98,6 @@ Partial Class frmAssessment
         Me.grpQuestion2.Name = "grpQuestion2"
         Me.grpQuestion2.Size = New System.Drawing.Size(436, 94)
         Me.grpQuestion2.TabIndex = 2
-        Me.grpQuestion2.TabStop = False
         Me.grpQuestion2.Text = "2. Which cymbals are opened and closed with a foot pedal?"
         '
         'radAnswer2A
@@ -138,7 +136,6 @@ Partial Class frmAssessment
         Me.grpQuestion3.Name = "grpQuestion3"
         Me.grpQuestion3.Size = New System.Drawing.Size(436, 94)
         Me.grpQuestion3.TabIndex = 3
-        Me.grpQuestion3.TabStop = False
         Me.grpQuestion3.Text = "3. In matched grip, how do the hands hold the sticks?"
         '
         'radAnswer3A
@@ -177,7 +174,6 @@ Partial Class frmAssessment
         Me.grpQuestion4.Name = "grpQuestion4"
         Me.grpQuestion4.Size = New System.Drawing.Size(436, 94)
         Me.grpQuestion4.TabIndex = 4
-        Me.grpQuestion4.TabStop = False
         Me.grpQuestion4.Text = "4. In a drum tab, what does each line stand for?"
         '
         'radAnswer4A
@@ -216,7 +212,6 @@ Partial Class frmAssessment
         Me.grpQuestion5.Name = "grpQuestion5"
         Me.grpQuestion5.Size = New System.Drawing.Size(436, 94)
         Me.grpQuestion5.TabIndex = 5
-        Me.grpQuestion5.TabStop = False
         Me.grpQuestion5.Text = "5. In 3/4 time, what does the top number 3 mean?"
         '
         'radAnswer5A
