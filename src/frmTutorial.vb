@@ -46,8 +46,8 @@ Public Class frmTutorial
 
     Private Sub btnAssessment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAssessment.Click
         lblPrompt.Focus()
-        Dim btnAssess As New frmAssessment
-        btnAssess.Show()
+        Dim Assess As New frmAssessment
+        Assess.Show()
     End Sub
 #End Region
     
