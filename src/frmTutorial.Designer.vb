@@ -72,7 +72,7 @@ Partial Class frmTutorial
         Me.TutorialsToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial1ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial2ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Tutorial3ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Tutorial3ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial4ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial5ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.AssessmentToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
@@ -84,7 +84,7 @@ Partial Class frmTutorial
         Me.TutorialsToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial1ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial2ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.TuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Tutorial3ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial4ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial5ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.AssessmentToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
@@ -451,7 +451,7 @@ Partial Class frmTutorial
         '
         'TutorialsToolStripMenuItem4
         '
-        Me.TutorialsToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tutorial1ToolStripMenuItem4, Me.Tutorial2ToolStripMenuItem4, Me.Tutorial3ToolStripMenuItem3, Me.Tutorial4ToolStripMenuItem4, Me.Tutorial5ToolStripMenuItem4})
+        Me.TutorialsToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tutorial1ToolStripMenuItem4, Me.Tutorial2ToolStripMenuItem4, Me.Tutorial3ToolStripMenuItem4, Me.Tutorial4ToolStripMenuItem4, Me.Tutorial5ToolStripMenuItem4})
         Me.TutorialsToolStripMenuItem4.Name = "TutorialsToolStripMenuItem4"
         Me.TutorialsToolStripMenuItem4.Size = New System.Drawing.Size(149, 22)
         Me.TutorialsToolStripMenuItem4.Text = "Tutorials"
@@ -468,11 +468,11 @@ Partial Class frmTutorial
         Me.Tutorial2ToolStripMenuItem4.Size = New System.Drawing.Size(124, 22)
         Me.Tutorial2ToolStripMenuItem4.Text = "Tutorial 2"
         '
-        'Tutorial3ToolStripMenuItem3
+        'Tutorial3ToolStripMenuItem4
         '
-        Me.Tutorial3ToolStripMenuItem3.Name = "Tutorial3ToolStripMenuItem3"
-        Me.Tutorial3ToolStripMenuItem3.Size = New System.Drawing.Size(124, 22)
-        Me.Tutorial3ToolStripMenuItem3.Text = "Tutorial 3"
+        Me.Tutorial3ToolStripMenuItem4.Name = "Tutorial3ToolStripMenuItem4"
+        Me.Tutorial3ToolStripMenuItem4.Size = New System.Drawing.Size(124, 22)
+        Me.Tutorial3ToolStripMenuItem4.Text = "Tutorial 3"
         '
         'Tutorial4ToolStripMenuItem4
         '
@@ -526,7 +526,7 @@ Partial Class frmTutorial
         '
         'TutorialsToolStripMenuItem3
         '
-        Me.TutorialsToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tutorial1ToolStripMenuItem3, Me.Tutorial2ToolStripMenuItem3, Me.TuToolStripMenuItem, Me.Tutorial4ToolStripMenuItem3, Me.Tutorial5ToolStripMenuItem3})
+        Me.TutorialsToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tutorial1ToolStripMenuItem3, Me.Tutorial2ToolStripMenuItem3, Me.Tutorial3ToolStripMenuItem3, Me.Tutorial4ToolStripMenuItem3, Me.Tutorial5ToolStripMenuItem3})
         Me.TutorialsToolStripMenuItem3.Name = "TutorialsToolStripMenuItem3"
         Me.TutorialsToolStripMenuItem3.Size = New System.Drawing.Size(149, 22)
         Me.TutorialsToolStripMenuItem3.Text = "Tutorials"
@@ -543,11 +543,11 @@ Partial Class frmTutorial
         Me.Tutorial2ToolStripMenuItem3.Size = New System.Drawing.Size(124, 22)
         Me.Tutorial2ToolStripMenuItem3.Text = "Tutorial 2"
         '
-        'TuToolStripMenuItem
+        'Tutorial3ToolStripMenuItem3
         '
-        Me.TuToolStripMenuItem.Name = "TuToolStripMenuItem"
-        Me.TuToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
-        Me.TuToolStripMenuItem.Text = "Tutorial 3"
+        Me.Tutorial3ToolStripMenuItem3.Name = "Tutorial3ToolStripMenuItem3"
+        Me.Tutorial3ToolStripMenuItem3.Size = New System.Drawing.Size(124, 22)
+        Me.Tutorial3ToolStripMenuItem3.Text = "Tutorial 3"
         '
         'Tutorial4ToolStripMenuItem3
         '
@@ -672,7 +672,7 @@ Partial Class frmTutorial
     Friend WithEvents TutorialsToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial1ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial2ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tutorial3ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial4ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial5ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssessmentToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
@@ -686,7 +686,7 @@ Partial Class frmTutorial
     Friend WithEvents TutorialsToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial1ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial2ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Tutorial3ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tutorial3ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial4ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial5ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssessmentToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem

@@ -66,11 +66,7 @@ Public Class frmTutorial
         Tut2.Show()
     End Sub
 
-    ''' <summary>
-    ''' In MenuStrip1 the Tutorial 3 entry is Tutorial3ToolStripMenuItem3, not the 4 suffix the
-    ''' other entries use.
-    ''' </summary>
-    Private Sub Tutorial3ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tutorial3ToolStripMenuItem3.Click
+    Private Sub Tutorial3ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tutorial3ToolStripMenuItem4.Click
         lblPrompt.Focus()
         Dim Tut3 As New frmTutorial3
         Tut3.Show()

@@ -30,7 +30,7 @@ Public Class frmTutorialTests
         Dim btnHotspots() As Button = {frmMain.btnTutorial1, frmMain.btnTutorial2, frmMain.btnTutorial3, frmMain.btnTutorial4,
             frmMain.btnTutorial5, frmMain.btnVisualTutorial, frmMain.btnAssessment}
         Dim mnuItems() As ToolStripMenuItem = {frmMain.Tutorial1ToolStripMenuItem4, frmMain.Tutorial2ToolStripMenuItem4,
-            frmMain.Tutorial3ToolStripMenuItem3, frmMain.Tutorial4ToolStripMenuItem4, frmMain.Tutorial5ToolStripMenuItem4,
+            frmMain.Tutorial3ToolStripMenuItem4, frmMain.Tutorial4ToolStripMenuItem4, frmMain.Tutorial5ToolStripMenuItem4,
             frmMain.VisualTutorialToolStripMenuItem2, frmMain.AssessmentToolStripMenuItem3}
         Dim strCaptions() As String = {"Tutorial 1: Drums", "Tutorial 2: Cymbals", "Tutorial 3: Holding Drum-Sticks",
             "Tutorial 4: Beats and Tabs", "Tutorial 5: Time Signatures", "Visual Tutorial", "Assessment"}
