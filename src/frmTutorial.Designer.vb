@@ -88,7 +88,7 @@ Partial Class frmTutorial
         Me.Tutorial4ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.Tutorial5ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.AssessmentToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.VirtualTutorialToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.VisualTutorialToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
@@ -519,7 +519,7 @@ Partial Class frmTutorial
         '
         'ProgramToolStripMenuItem3
         '
-        Me.ProgramToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TutorialsToolStripMenuItem3, Me.AssessmentToolStripMenuItem2, Me.VirtualTutorialToolStripMenuItem1, Me.ExitToolStripMenuItem3})
+        Me.ProgramToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TutorialsToolStripMenuItem3, Me.AssessmentToolStripMenuItem2, Me.VisualTutorialToolStripMenuItem3, Me.ExitToolStripMenuItem3})
         Me.ProgramToolStripMenuItem3.Name = "ProgramToolStripMenuItem3"
         Me.ProgramToolStripMenuItem3.Size = New System.Drawing.Size(65, 20)
         Me.ProgramToolStripMenuItem3.Text = "Program"
@@ -567,11 +567,11 @@ Partial Class frmTutorial
         Me.AssessmentToolStripMenuItem2.Size = New System.Drawing.Size(149, 22)
         Me.AssessmentToolStripMenuItem2.Text = "Assessment"
         '
-        'VirtualTutorialToolStripMenuItem1
+        'VisualTutorialToolStripMenuItem3
         '
-        Me.VirtualTutorialToolStripMenuItem1.Name = "VirtualTutorialToolStripMenuItem1"
-        Me.VirtualTutorialToolStripMenuItem1.Size = New System.Drawing.Size(149, 22)
-        Me.VirtualTutorialToolStripMenuItem1.Text = "Visual Tutorial"
+        Me.VisualTutorialToolStripMenuItem3.Name = "VisualTutorialToolStripMenuItem3"
+        Me.VisualTutorialToolStripMenuItem3.Size = New System.Drawing.Size(149, 22)
+        Me.VisualTutorialToolStripMenuItem3.Text = "Visual Tutorial"
         '
         'ExitToolStripMenuItem3
         '
@@ -676,7 +676,7 @@ Partial Class frmTutorial
     Friend WithEvents Tutorial4ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Tutorial5ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssessmentToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VirtualTutorialToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisualTutorialToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
